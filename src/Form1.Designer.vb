@@ -174,8 +174,6 @@ Partial Class Form1
         '
         'ComboBoxITEM
         '
-        Me.ComboBoxITEM.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.ITEMTABLEBindingSource, "ITEM", True))
-        Me.ComboBoxITEM.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ITEMTABLEBindingSource, "ITEM", True))
         Me.ComboBoxITEM.DataSource = Me.ITEMTABLEBindingSource
         Me.ComboBoxITEM.DisplayMember = "ITEM"
         Me.ComboBoxITEM.FormattingEnabled = True

@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class Form1
     Dim objConnection As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=|DataDirectory|\SALEDETAIL.accdb")
+    Dim blnNewSale As Boolean
     Dim objDataAdapter As New OleDbDataAdapter("SELECT * FROM SALE", objConnection)
     Dim ObjDataTable As DataTable
     Dim objDataSet As DataSet
@@ -16,6 +17,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBoxSRNO_Leave(sender As System.Object, e As System.EventArgs) Handles TextBoxSRNO.Leave
+        If Trim(TextBoxSRNO.Text) = "" Or blnNewSale Then Exit Sub
         ' OleDb matches "?" placeholders by position, not name, so parameters must be added in
         ' placeholder order.
         Dim objQuery As String = "Select * from SALE where SRNO = ?"
@@ -43,6 +45,66 @@ Public Class Form1
             TextBoxSRNO.Focus()
             TextBoxSRNO.SelectAll()
         End If
+    End Sub
+
+    Sub ClearBoxes()
+        TextBoxSRNO.Clear()
+        TextBoxCUSTNAME.Clear()
+        TextBoxSDATE.Clear()
+        ComboBoxITEM.Text = ""
+        TextBoxQTY.Clear()
+        TextBoxRATE.Clear()
+        TextBoxAMOUNT.Clear()
+    End Sub
+
+    ' Adds the values of the boxes after SRNO, in the order of SALE's columns.
+    Sub AddSaleValues(objCommand As OleDbCommand)
+        objCommand.Parameters.AddWithValue("CUSTNAME", TextBoxCUSTNAME.Text)
+        objCommand.Parameters.AddWithValue("SDATE", TextBoxSDATE.Text)
+        objCommand.Parameters.AddWithValue("ITEM", ComboBoxITEM.Text)
+        objCommand.Parameters.AddWithValue("QTY", TextBoxQTY.Text)
+        objCommand.Parameters.AddWithValue("RATE", TextBoxRATE.Text)
+        objCommand.Parameters.AddWithValue("AMOUNT", TextBoxAMOUNT.Text)
+    End Sub
+
+    ' Runs the command, then fills SALE again so that the navigator follows the database.
+    Sub RunCommand(objCommand As OleDbCommand)
+        objConnection.Open()
+        objCommand.ExecuteNonQuery()
+        objConnection.Close()
+        Me.SALETableAdapter.Fill(Me.SALEDETAILDataSet.SALE)
+    End Sub
+
+    Private Sub BtnAdd_Click(sender As System.Object, e As System.EventArgs) Handles BtnAdd.Click
+        ClearBoxes()
+        blnNewSale = True
+        TextBoxSRNO.Focus()
+    End Sub
+
+    Private Sub BtnSave_Click(sender As System.Object, e As System.EventArgs) Handles BtnSave.Click
+        Dim objCommand As OleDbCommand = New OleDbCommand("INSERT INTO SALE (SRNO, CUSTNAME, SDATE, ITEM, QTY, RATE, AMOUNT) VALUES (?, ?, ?, ?, ?, ?, ?)", objConnection)
+        objCommand.Parameters.AddWithValue("SRNO", Trim(TextBoxSRNO.Text))
+        AddSaleValues(objCommand)
+        RunCommand(objCommand)
+        blnNewSale = False
+    End Sub
+
+    Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit.Click
+        Dim objCommand As OleDbCommand = New OleDbCommand("UPDATE SALE SET CUSTNAME = ?, SDATE = ?, ITEM = ?, QTY = ?, RATE = ?, AMOUNT = ? WHERE SRNO = ?", objConnection)
+        AddSaleValues(objCommand)
+        objCommand.Parameters.AddWithValue("SRNO", Trim(TextBoxSRNO.Text))
+        RunCommand(objCommand)
+    End Sub
+
+    Private Sub BtnDelete_Click(sender As System.Object, e As System.EventArgs) Handles BtnDelete.Click
+        Dim objCommand As OleDbCommand = New OleDbCommand("DELETE FROM SALE WHERE SRNO = ?", objConnection)
+        objCommand.Parameters.AddWithValue("SRNO", Trim(TextBoxSRNO.Text))
+        RunCommand(objCommand)
+        ClearBoxes()
+    End Sub
+
+    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs) Handles BtnExit.Click
+        Me.Close()
     End Sub
 
     Private Sub TextBoxSRNO_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxSRNO.TextChanged
