@@ -106,11 +106,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub LeavingAnEmptyOrNewSrnoLooksNothingUp()
+    Public Sub LeavingTheEmptySrnoLooksNothingUp()
         LookUp("")
-        Click("BtnAdd")
-        Assert.Same(Box("TextBoxSRNO"), form.ActiveControl)
-        LookUp("103")
         Assert.Empty(messages)
     End Sub
 
@@ -118,6 +115,7 @@ Public Class Form1Tests
     Public Sub AddEmptiesTheBoxesAndSaveStoresTheSale()
         LookUp("101")
         Click("BtnAdd")
+        Assert.Same(Box("TextBoxSRNO"), form.ActiveControl)
         Assert.All({"TextBoxSRNO", "TextBoxCUSTNAME", "TextBoxSDATE", "ComboBoxITEM", "TextBoxQTY", "TextBoxRATE", "TextBoxAMOUNT"}, Sub(n) Assert.Equal("", Box(n).Text))
         LookUp("103")
         FillSale("MEENA", "NOTEBOOK")
