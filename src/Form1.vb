@@ -32,17 +32,18 @@ Public Class Form1
 
         If objResultTable.Rows.Count <> 0 Then
             ' Values are read by column position from SELECT *, so reordering SALE's columns
-            ' changes which value fills each box.
-            TextBoxCUSTNAME.Text = objResultTable.Rows(0).Item(2)
-            TextBoxSDATE.Text = objResultTable.Rows(0).Item(3)
-            ComboBoxITEM.Text = objResultTable.Rows(0).Item(4)
-            TextBoxQTY.Text = objResultTable.Rows(0).Item(5)
-            TextBoxRATE.Text = objResultTable.Rows(0).Item(6)
-            TextBoxAMOUNT.Text = objResultTable.Rows(0).Item(7)
+            ' changes which value fills each box. An empty (null) column leaves its box empty.
+            TextBoxCUSTNAME.Text = objResultTable.Rows(0).Item(2) & ""
+            TextBoxSDATE.Text = objResultTable.Rows(0).Item(3) & ""
+            ComboBoxITEM.Text = objResultTable.Rows(0).Item(4) & ""
+            TextBoxQTY.Text = objResultTable.Rows(0).Item(5) & ""
+            TextBoxRATE.Text = objResultTable.Rows(0).Item(6) & ""
+            TextBoxAMOUNT.Text = objResultTable.Rows(0).Item(7) & ""
         Else
             MsgBox("SRNO NOT FOUND")
             ' Selecting the text lets the user type a new number straight over the one not found.
-            TextBoxSRNO.Focus()
+            ' Focus may not be set inside Leave, so it goes back once the move away has ended.
+            BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf TextBoxSRNO.Focus))
             TextBoxSRNO.SelectAll()
         End If
     End Sub
@@ -70,8 +71,12 @@ Public Class Form1
     ' Runs the command, then fills SALE again so that the navigator follows the database.
     Sub RunCommand(objCommand As OleDbCommand)
         objConnection.Open()
-        objCommand.ExecuteNonQuery()
-        objConnection.Close()
+        Try
+            objCommand.ExecuteNonQuery()
+        Finally
+            ' A command that fails must not leave the connection open for the next one.
+            objConnection.Close()
+        End Try
         Me.SALETableAdapter.Fill(Me.SALEDETAILDataSet.SALE)
     End Sub
 

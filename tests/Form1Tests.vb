@@ -9,6 +9,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly form As Form1
+    Private ReadOnly database As String
     Private ReadOnly messages As New List(Of String)
     Private WithEvents messageCloser As New Timer() With {.Interval = 50}
 
@@ -16,12 +17,10 @@ Public Class Form1Tests
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        database = Path.Combine(folder, "SALEDETAIL.accdb")
         form = New Form1()
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "SALEDETAIL.accdb"))
-            connection.Open()
-            Call New SqliteCommand("INSERT INTO SALE (SRNO, CUSTNAME, SDATE, ITEM, QTY, RATE, AMOUNT) VALUES " &
-                "(101, 'RAVI', '15/12/2026', 'PEN', 3, 2.5, 7.5), (102, 'ASHA', '16/12/2026', 'ERASER', 2, 1.25, 2.5)", connection).ExecuteNonQuery()
-        End Using
+        RunSql("INSERT INTO SALE (SRNO, CUSTNAME, SDATE, ITEM, QTY, RATE, AMOUNT) VALUES " &
+            "(101, 'RAVI', '15/12/2026', 'PEN', 3, 2.5, 7.5), (102, 'ASHA', '16/12/2026', 'ERASER', 2, 1.25, 2.5)")
         form.Show()
         Application.DoEvents()
         messageCloser.Start()
@@ -38,6 +37,13 @@ Public Class Form1Tests
             messages.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
             box.Close()
         Next
+    End Sub
+
+    Private Sub RunSql(sql As String)
+        Using connection As New SqliteConnection("Data Source=" & database)
+            connection.Open()
+            Call New SqliteCommand(sql, connection).ExecuteNonQuery()
+        End Using
     End Sub
 
     Private Function Box(name As String) As Control
@@ -92,9 +98,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LookUpFillsTheBoxesFromTheSale()
+        Dim boxes = {"TextBoxCUSTNAME", "TextBoxSDATE", "ComboBoxITEM", "TextBoxQTY", "TextBoxRATE", "TextBoxAMOUNT"}
         LookUp(" 102 ")
-        Assert.Equal({"ASHA", "16/12/2026", "ERASER", "2", "1.25", "2.5"},
-                     {"TextBoxCUSTNAME", "TextBoxSDATE", "ComboBoxITEM", "TextBoxQTY", "TextBoxRATE", "TextBoxAMOUNT"}.Select(Function(n) Box(n).Text))
+        Assert.Equal({"ASHA", "16/12/2026", "ERASER", "2", "1.25", "2.5"}, boxes.Select(Function(n) Box(n).Text))
+        ' A sale with empty columns empties their boxes.
+        RunSql("UPDATE SALE SET CUSTNAME = NULL, SDATE = NULL, ITEM = NULL, QTY = NULL, RATE = NULL, AMOUNT = NULL WHERE SRNO = 102")
+        LookUp("102")
+        Assert.All(boxes, Sub(n) Assert.Equal("", Box(n).Text))
         Assert.Empty(messages)
     End Sub
 
